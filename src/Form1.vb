@@ -1336,6 +1336,7 @@ Public Class Form1
             End If
 
             ProgressBar1.Visible = True
+            Button中断.Visible = True
 
             Dim enum1 As Integer = ListBox作成リスト.Items.Count - 1
             ProgressBar1.Maximum = enum1
@@ -1357,6 +1358,7 @@ Public Class Form1
                 If 中断せよ Then Exit For
             Next
             ProgressBar1.Visible = False
+            Button中断.Visible = ProgressBarJob.Visible
         End With
     End Sub
 

@@ -87,11 +87,15 @@ Public Module Module共通
     End Function
 
     ''' <summary>
-    ''' ファイルやフォルダを関連付けられたプログラムで開く。
+    ''' ファイルやフォルダを関連付けられたプログラムで開く。Mono は Unix で関連付けを開けないので xdg-open に渡す。
     ''' </summary>
     Public Sub 外部起動(ByVal p As String)
         Try
-            Process.Start(p)
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                Process.Start("xdg-open", """" & p & """")
+            Else
+                Process.Start(p)
+            End If
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
