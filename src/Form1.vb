@@ -66,10 +66,11 @@ Public Class Form1
         JOB指令ファイル = "" : 処理対象文字CSV = "" : 設定ファイル = ""
 
         ' Each argument is a two-character switch followed by its value. An argument with no known
-        ' switch is treated as a path and judged by its extension.
+        ' switch, or an existing file (a Unix path such as /tmp/a.letjob starts like a switch), is
+        ' treated as a path and judged by its extension.
         For Each s1 In My.Application.CommandLineArgs
             Dim val As String = Mid(s1, 3)
-            Select Case Mid(s1, 1, 2).ToLower
+            Select Case If(File.Exists(s1), "", Mid(s1, 1, 2).ToLower)
                 Case "/t"
                     処理対象文字CSV = val
                 Case "/f"

@@ -288,7 +288,7 @@ Public Class Formリスト作成
 
 
     Private Sub ファイル名群をリスト()
-        Dim fP = 設定.data.ファイル名フォルダ
+        Dim fP = Get正式path(設定.data.ファイル名フォルダ)
         If Not Directory.Exists(fP) Then Exit Sub
 
         '旧画像文字列リスト
