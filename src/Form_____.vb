@@ -706,10 +706,10 @@ Public Class Formリスト作成
             Dim ext = Path.GetExtension(p).ToLower()
             If ext = ".txt" Then
                 ' Changing the tab fires SelectedIndexChanged, which rebuilds the list when the
-                ' index actually changes. The word file is then loaded into 画像文字列s.
+                ' index actually changes. The list is then rebuilt from the dropped word file.
                 Me.TabControl1.SelectedIndex = 2
                 単語ファイルパス = p
-                単語リスト登録()
+                作成リストmake()
             End If
         End If
     End Sub
