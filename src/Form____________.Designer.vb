@@ -93,6 +93,7 @@ Partial Class Formファイル名からリスト作成
         '
         Me.GroupBox方式.Controls.Add(Me.RadioButton0)
         Me.GroupBox方式.Controls.Add(Me.RadioButton1)
+        Me.GroupBox方式.Controls.Add(Me.RadioButton2)
         Me.GroupBox方式.Controls.Add(Me.ComboBox区切1)
         Me.GroupBox方式.Controls.Add(Me.NumericUpDown先頭桁)
         Me.GroupBox方式.Controls.Add(Me.Label1文字目以後)
@@ -123,7 +124,7 @@ Partial Class Formファイル名からリスト作成
         '
         Me.RadioButton2.AutoSize = True
         Me.RadioButton2.ForeColor = System.Drawing.Color.Blue
-        Me.RadioButton2.Location = New System.Drawing.Point(24, 256)
+        Me.RadioButton2.Location = New System.Drawing.Point(16, 152)
         Me.RadioButton2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.RadioButton2.Name = "RadioButton2"
         Me.RadioButton2.Size = New System.Drawing.Size(258, 34)
@@ -242,7 +243,6 @@ Partial Class Formファイル名からリスト作成
         Me.BackColor = System.Drawing.Color.Honeydew
         Me.ClientSize = New System.Drawing.Size(709, 427)
         Me.Controls.Add(Me.Button閉じる)
-        Me.Controls.Add(Me.RadioButton2)
         Me.Controls.Add(Me.Label対象フォルダ)
         Me.Controls.Add(Me.TextBoxファイル名フォルダ)
         Me.Controls.Add(Me.Button参照_対象)
