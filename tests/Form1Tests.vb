@@ -80,6 +80,22 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub Preview_resizes_by_dragging_its_right_and_bottom_edges()
+        Dim f = StartForm1(List2)
+        Dim drag = Sub(edge As Point, by As Size)
+                       Dim pt = f.PictureBox1.PointToScreen(edge)
+                       Xdotool("mousemove " & pt.X - 10 & " " & pt.Y - 10 & " sleep 0.1 mousemove " & pt.X & " " & pt.Y &
+                               " sleep 0.1 mousedown 1 sleep 0.1 mousemove " & pt.X + by.Width & " " & pt.Y + by.Height & " sleep 0.1 mouseup 1 sleep 0.1")
+                   End Sub
+        drag(New Point(f.PictureBox1.ClientSize.Width - 1, 20), New Size(60, 0))
+        Assert.Equal(260D, f.NumericUpDownX.Value)
+        drag(New Point(f.PictureBox1.ClientSize.Width \ 2, f.PictureBox1.ClientSize.Height - 1), New Size(0, 30))
+        Assert.Equal(100D, f.NumericUpDownY.Value)
+        Assert.Equal(New Size(260, 100), f.PictureBox1.Image.Size)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub Shadow_follows_direction_distance_and_blur()
         Dim f = StartForm1(List2)
         f.NumericUpDownY.Value = 120
@@ -274,6 +290,14 @@ Public Class Form1Tests
         Assert.Equal(".png", f.ComboBox拡張子.Text)
         Assert.Equal(outDir, f.TextBox出力フォルダ.Text)
         Assert.Equal(321, f.PictureBox1.Image.Width)
+        Dim other = Path.Combine(TempDir(), "other.letset")
+        AnsweringFileDialog(Sub() f.Button設定保存.PerformClick(), other)
+        f.NumericUpDownFontSize.Value = 12
+        f.CheckBox影字.Checked = False
+        AnsweringFileDialog(Sub() f.Button設定読込.PerformClick(), other)
+        Assert.Equal("other", f.TextBox設定名.Text)
+        Assert.Equal(30D, f.NumericUpDownFontSize.Value)
+        Assert.True(f.CheckBox影字.Checked)
         f.Close()
     End Sub
 
@@ -284,6 +308,14 @@ Public Class Form1Tests
         File.WriteAllText(Path.Combine(d, "x.txt"), "")
         Drop(f.TextBox出力フォルダ, Path.Combine(d, "x.txt"))
         Assert.Equal(d, f.TextBox出力フォルダ.Text)
+        Dim chosen = TempDir()
+        Answering(Of Form)(Sub() f.Button参照_出力.PerformClick(),
+            Sub(dialog)
+                f.FolderBrowserDialog1.SelectedPath = chosen
+                dialog.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
+            End Sub, Function(x) x.Text = "Browse For Folder")
+        Assert.Equal(chosen, f.TextBox出力フォルダ.Text)
+        f.TextBox出力フォルダ.Text = d
         Dim opened = RecordOpened()
         Click(f.Label出力フォルダ2)
         Assert.Equal(d, WaitForFile(opened))

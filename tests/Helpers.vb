@@ -132,6 +132,17 @@ Module Events
         Return Path.Combine(d, "opened")
     End Function
 
+    ''' <summary>
+    ''' Real pointer input through xdotool, pumping the window's events until it is done.
+    ''' </summary>
+    Sub Xdotool(args As String)
+        Dim p = Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False})
+        Do Until p.HasExited
+            Application.DoEvents()
+        Loop
+        Helpers.Pump()
+    End Sub
+
     Function WaitForFile(p As String) As String
         For i = 1 To 50
             If File.Exists(p) Then Return File.ReadAllText(p).Trim
@@ -145,11 +156,11 @@ Module Dialogs
     ''' <summary>
     ''' Runs the action, answering the first form of type T that it opens with answer.
     ''' </summary>
-    Sub Answering(Of T As Form)(action As Action, answer As Action(Of T))
+    Sub Answering(Of T As Form)(action As Action, answer As Action(Of T), Optional which As Func(Of T, Boolean) = Nothing)
         Dim done = False
         Dim tm As New Timer With {.Interval = 50}
         AddHandler tm.Tick, Sub()
-                                Dim frm = Application.OpenForms.OfType(Of T).FirstOrDefault
+                                Dim frm = Application.OpenForms.OfType(Of T).FirstOrDefault(If(which, Function(x) True))
                                 If frm Is Nothing OrElse done Then Return
                                 done = True
                                 tm.Stop()
