@@ -166,6 +166,13 @@ Public Class Form1Tests
         Drop(f.PictureBox1, p)
         Assert.True(f.CheckBox背景画像.Checked)
         Assert.Equal(Color.Lime.ToArgb, New Bitmap(f.PictureBox1.Image).GetPixel(199, 69).ToArgb)
+        Dim chosen = Path.Combine(TempDir(), "blue.png")
+        Using b As New Bitmap(200, 70)
+            Graphics.FromImage(b).Clear(Color.Blue)
+            b.Save(chosen, Imaging.ImageFormat.Png)
+        End Using
+        AnsweringFileDialog(Sub() f.Button背景画像.PerformClick(), chosen)
+        Assert.Equal(Color.Blue.ToArgb, New Bitmap(f.PictureBox1.Image).GetPixel(199, 69).ToArgb)
         f.CheckBox背景画像.Checked = False
         f.CheckBox背景透過.Checked = True
         Assert.Equal(0, New Bitmap(f.PictureBox1.Image).GetPixel(199, 69).A)
