@@ -158,20 +158,18 @@ Public Class Form1Tests
     <Fact>
     Public Sub Dropped_background_image_is_drawn_and_one_colour_background_can_be_transparent()
         Dim f = StartForm1(List2)
-        Dim p = Path.Combine(TempDir(), "back.png")
-        Using b As New Bitmap(200, 70)
-            Graphics.FromImage(b).Clear(Color.Lime)
-            b.Save(p, Imaging.ImageFormat.Png)
-        End Using
-        Drop(f.PictureBox1, p)
+        Dim solid = Function(c As Color)
+                        Dim p = Path.Combine(TempDir(), "back.png")
+                        Using b As New Bitmap(200, 70)
+                            Graphics.FromImage(b).Clear(c)
+                            b.Save(p, Imaging.ImageFormat.Png)
+                        End Using
+                        Return p
+                    End Function
+        Drop(f.PictureBox1, solid(Color.Lime))
         Assert.True(f.CheckBox背景画像.Checked)
         Assert.Equal(Color.Lime.ToArgb, New Bitmap(f.PictureBox1.Image).GetPixel(199, 69).ToArgb)
-        Dim chosen = Path.Combine(TempDir(), "blue.png")
-        Using b As New Bitmap(200, 70)
-            Graphics.FromImage(b).Clear(Color.Blue)
-            b.Save(chosen, Imaging.ImageFormat.Png)
-        End Using
-        AnsweringFileDialog(Sub() f.Button背景画像.PerformClick(), chosen)
+        AnsweringFileDialog(Sub() f.Button背景画像.PerformClick(), solid(Color.Blue))
         Assert.Equal(Color.Blue.ToArgb, New Bitmap(f.PictureBox1.Image).GetPixel(199, 69).ToArgb)
         f.CheckBox背景画像.Checked = False
         f.CheckBox背景透過.Checked = True

@@ -179,23 +179,11 @@ Module Dialogs
     ''' Runs the action, typing path into the file dialog it opens and pressing its Open or Save button.
     ''' </summary>
     Sub AnsweringFileDialog(action As Action, p As String)
-        Dim done = False
-        Dim tm As New Timer With {.Interval = 50}
-        AddHandler tm.Tick, Sub()
-                                Dim frm = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType.Name = "DialogForm")
-                                If frm Is Nothing OrElse done Then Return
-                                done = True
-                                tm.Stop()
-                                Dim cs = frm.Controls.Cast(Of Control)
-                                cs.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = p
-                                cs.OfType(Of Button).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
-                            End Sub
-        tm.Start()
-        Try
-            action()
-        Finally
-            tm.Dispose()
-        End Try
-        Assert.True(done)
+        Answering(Of Form)(action,
+            Sub(frm)
+                Dim cs = frm.Controls.Cast(Of Control)
+                cs.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = p
+                cs.OfType(Of Button).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+            End Sub, Function(x) x.GetType.Name = "DialogForm")
     End Sub
 End Module
