@@ -76,6 +76,13 @@ Public Class Form1Tests
         f.CheckBox太字.Checked = False
         f.CheckBox下線.Checked = True
         Assert.True(Ink(f.PictureBox1.Image).Bottom > plain.Bottom)
+        Answering(Of Form)(Sub() f.ButtonFont参照.PerformClick(),
+            Sub(dialog)
+                f.FontDialog1.Font = New Font("DejaVu Sans", 20, FontStyle.Bold)
+                dialog.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
+            End Sub, Function(x) x.Text = "Font")
+        Assert.Equal({"DejaVu Sans", "20", "True", "False"}, {f.ComboBoxFont名.Text, CStr(f.NumericUpDownFontSize.Value), CStr(f.CheckBox太字.Checked), CStr(f.CheckBox下線.Checked)})
+        Assert.True(Ink(f.PictureBox1.Image).Height < plain.Height)
         f.Close()
     End Sub
 
