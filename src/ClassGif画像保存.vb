@@ -83,9 +83,9 @@ Public Class ClassGif画像保存
     Private Shared Function 近い色(ByVal パレット As List(Of Integer), ByVal c As Integer) As Byte
         Dim 最小 As Integer = Integer.MaxValue
         Dim ret As Integer = 1
+        Dim q As Color = Color.FromArgb(c)
         For i = 1 To パレット.Count - 1
             Dim p As Color = Color.FromArgb(パレット(i))
-            Dim q As Color = Color.FromArgb(c)
             Dim d As Integer = (CInt(p.R) - q.R) ^ 2 + (CInt(p.G) - q.G) ^ 2 + (CInt(p.B) - q.B) ^ 2
             If d < 最小 Then 最小 = d : ret = i
         Next
