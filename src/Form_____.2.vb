@@ -7,6 +7,8 @@ Public Class Formリスト編集
         ' Rebinds the grid to DatasetG instead of the designer's DataSet1; the DataMember D処理リスト
         ' set in the designer still picks the table.
         D処理リストBindingSource.DataSource = DatasetG
+        ' Mono's DataGridView adds blank rows and throws through its new-row line, so Mono has none.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then DataGridView1.AllowUserToAddRows = False
     End Sub
 
     Private Sub Button一括生成_Click(sender As Object, e As EventArgs) Handles Button一括生成.Click

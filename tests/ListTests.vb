@@ -35,8 +35,12 @@ Public Class ListTests
                 Assert.False(edit.Button一括生成.Visible)
                 make.TextBox数字範囲最後.Text = "5"
                 make.Button数値適用.PerformClick()
+                Dim cell = edit.DataGridView1.GetCellDisplayRectangle(1, 2, False)
+                Dim pt = edit.DataGridView1.PointToScreen(New Point(cell.X + 5, cell.Y + cell.Height \ 2))
+                Xdotool("mousemove " & pt.X & " " & pt.Y & " sleep 0.1 click 1 sleep 0.2")
                 make.Close()
             End Sub)
+        Assert.Equal({"1", "2", "3", "4", "5"}, DatasetG.D処理リスト.Rows.Cast(Of DataRow).Select(Function(r) r(1)))
         Assert.Equal(5, f.ListBox作成リスト.Items.Count)
         Assert.Equal("1", f.TextBox文字.Text)
         f.Close()
