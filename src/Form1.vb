@@ -102,10 +102,11 @@ Public Class Form1
 
 
         If Job指令 = "" Then
+            ' /i replaces the settings file, as a bare .letset path does, and /f the list file.
+            If 設定ファイル <> "" Then 設定ファイパス = 設定ファイル
             設定読込(設定ファイパス)                                '処理対象読込にて設定ファイルパス登録
             If 出力フォルダ <> "" Then TextBox出力フォルダ.Text = 出力フォルダ
-            ' /i replaces the list file, while a bare .letset path replaces the settings file.
-            If 設定ファイル <> "" Then 処理対象リストファイル = 設定ファイル
+            If 処理対象 <> "" Then 処理対象リストファイル = 処理対象
             read辞書text()
 
             If 実行種別 <> "" Then
@@ -245,7 +246,7 @@ Public Class Form1
 
         PictureBox1.Width = NumericUpDownX.Value
         PictureBox1.Height = NumericUpDownY.Value
-        PictureBox1.CreateGraphics()
+        PictureBox1.CreateGraphics().Dispose()
 
         Dim font As Font = GetFont()
         Dim 改行指示記号 As String = TextBox改行指示記号.Text
@@ -274,7 +275,7 @@ Public Class Form1
         g1.Clear(地色)
 
         ' 文字を描画するのに必要な矩形のサイズを測定する
-        Dim sizeTest As SizeF = g1.MeasureString(tsMax, font, 1000, ov)
+        Dim sizeTest As SizeF = g1.MeasureString(tsMax, font, Integer.MaxValue, ov)
         ' Line pitch is the measured line height plus the extra spacing. The designer allows
         ' spacing down to -1000, so lines can overlap.
         Dim 行間隔 As Integer = CInt(NumericUpDown行間.Value + sizeTest.Height)
@@ -368,10 +369,12 @@ Public Class Form1
         If BIG拡大 Then
             g1.DrawImage(bmp描画, 0, 0, bmp.Width, bmp.Height)
             PictureBox1.Image = bmp
+            g1.Dispose()
         Else
             PictureBox1.Image = bmp描画
         End If
         g描画.Dispose()
+        If BIG拡大 Then bmp描画.Dispose()
     End Sub
 
     ''' <summary>
@@ -594,7 +597,7 @@ Public Class Form1
             Dim 文字間隔 As Integer = System.Convert.ToInt32(NumericUpDown字間隔.Value)
             Dim xy2 As RectangleF = xy        'xyを基礎に改造した矩形指定
             Dim alen As Integer = Len(表示文字列)       '文字数
-            Dim w1 As Integer = CInt(g.MeasureString(表示文字列, font, 1000, ov).Width)  'もともとの幅
+            Dim w1 As Integer = CInt(g.MeasureString(表示文字列, font, Integer.MaxValue, ov).Width)  'もともとの幅
             ' Width needed for the line. Example: measured 100, 5 characters, spacing 4 gives 100
             ' + 1 + 20 = 121.
             Dim w2 As Integer = w1 + 1 + alen * 文字間隔     '実質必要幅
@@ -625,15 +628,18 @@ Public Class Form1
                 Next p
 
                 Dim sf As New StringFormat()
-                ' GDI+ accepts at most 32 measurable character ranges, so this branch needs lines
-                ' of 32 characters or fewer.
-                sf.SetMeasurableCharacterRanges(cr)
 
                 '各文字の描画領域を求める
                 xy2.X = left
                 xy2.Width = w2
 
-                Dim rectAry As Region() = g.MeasureCharacterRanges(表示文字列, font, xy2, sf)
+                ' GDI+ accepts at most 32 measurable character ranges, so a longer line is measured
+                ' 32 characters at a time.
+                Dim rectAry(alen - 1) As Region
+                For p = 0 To alen - 1 Step 32
+                    sf.SetMeasurableCharacterRanges(cr.Skip(p).Take(32).ToArray)
+                    g.MeasureCharacterRanges(表示文字列, font, xy2, sf).CopyTo(rectAry, p)
+                Next
                 Dim x As Integer = left
 
                 For m = 1 To alen
@@ -891,7 +897,7 @@ Public Class Form1
             .Font = GetFont()
             If .ShowDialog() = DialogResult.OK Then
                 ComboBoxFont名.Text = .Font.Name
-                NumericUpDownFontSize.Value = CDec(.Font.Size)
+                NumericUpDownFontSize.Value = CDec(.Font.Size * 解像度倍数)
                 CheckBox太字.Checked = .Font.Bold
                 CheckBox斜体.Checked = .Font.Italic
                 CheckBox消線.Checked = .Font.Strikeout

@@ -53,6 +53,7 @@ Public Class Formリスト作成
 
     Private 画像文字列s As New ArrayList
     Private 準備中 As Boolean = True
+    Private 作成回数 As Integer
 
 
     Private Sub Button適用_Click(sender As Object, e As EventArgs) Handles Button数値適用.Click
@@ -63,6 +64,8 @@ Public Class Formリスト作成
         ' While 準備中 is True, the control values set in 設定読込 fire change handlers. This guard stops
         ' each of them from rebuilding the list before loading ends.
         If 準備中 Then Exit Sub
+        作成回数 += 1
+        Dim 回 As Integer = 作成回数
 
         Dim ocursor = Me.Cursor
         Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
@@ -101,7 +104,9 @@ Public Class Formリスト作成
                             fmt = "{0:" + Me.ComboBox数値表現.Text + "}"
                             ss = String.Format(fmt, f)
                             .Add(ss)
-                            f += mode
+                            ' Rounded so that adding a step such as 0.01 many times still ends
+                            ' exactly on the last value.
+                            f = Math.Round(f + mode, 10)
                         Loop
                     Catch ex As Exception
                         MsgBox(ex.Message)
@@ -176,6 +181,10 @@ Public Class Formリスト作成
         ' The apply button is hidden after a rebuild and shown again when the range text is
         ' edited.
         Me.Button数値適用.Visible = False
+
+        ' A call made through DoEvents while this one was adding items has rebuilt the list, and
+        ' this one has added its remaining items after them, so the list is built once more.
+        If 回 <> 作成回数 Then 作成リストmake()
     End Sub
 
     ''' <summary>

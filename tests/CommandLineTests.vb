@@ -26,7 +26,7 @@ Public Class CommandLineTests
         File.WriteAllBytes(list, Text.Encoding.GetEncoding(932).GetBytes("一" & vbTab & "Alpha" & vbCrLf & "二" & vbTab & "Beta" & vbCrLf & "三" & vbTab & "Alpha" & vbCrLf))
         If File.Exists(Path.Combine(AppDir, "letset", "default.letset")) Then File.Delete(Path.Combine(AppDir, "letset", "default.letset"))
         Dim out = Path.Combine(d, "out")
-        Dim p = Run(60000, Settings(300), "/j", "/o" & out, "/i" & list, "/mshift_jis")
+        Dim p = Run(60000, "/i" & Settings(300), "/j", "/o" & out, "/f" & list, "/mshift_jis")
         Assert.True(p.HasExited)
         Dim bytes = Function(n As String) File.ReadAllBytes(Path.Combine(out, n & ".png"))
         Assert.Equal(bytes("一"), bytes("三"))

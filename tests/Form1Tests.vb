@@ -57,6 +57,9 @@ Public Class Form1Tests
         f.ComboBox横配置.SelectedItem = "左詰"
         f.NumericUpDown字間隔.Value = 20
         Assert.InRange(Ink(f.PictureBox1.Image).Width - left.Width, 30, 50)
+        f.TextBox文字.Text = "ABCDEFGHIJKLMNOPQRSTUVWXYZ ABCDEFGHIJ"
+        Assert.InRange(Ink(f.PictureBox1.Image).Width, 300, 400)
+        f.TextBox文字.Text = "ABC"
         f.NumericUpDown字間隔.Value = 0
         f.NumericUpDown左右余白.Value = 20
         Assert.InRange(Ink(f.PictureBox1.Image).X, 45, 55)
@@ -66,9 +69,11 @@ Public Class Form1Tests
     <Fact>
     Public Sub Preview_shrinks_a_line_wider_than_the_picture_and_draws_font_styles()
         Dim f = StartForm1(List2)
+        f.NumericUpDownY.Value = 240
         f.TextBox文字.Text = "A very long line of text to draw"
         Dim wide = Ink(f.PictureBox1.Image)
         Assert.True(wide.Left >= 0 AndAlso wide.Right <= 200 AndAlso wide.Width > 150)
+        Assert.Equal(1, InkBands(f.PictureBox1.Image))
         f.TextBox文字.Text = "Ab"
         Dim plain = Ink(f.PictureBox1.Image)
         f.CheckBox太字.Checked = True
@@ -83,6 +88,14 @@ Public Class Form1Tests
             End Sub, Function(x) x.Text = "Font")
         Assert.Equal({"DejaVu Sans", "20", "True", "False"}, {f.ComboBoxFont名.Text, CStr(f.NumericUpDownFontSize.Value), CStr(f.CheckBox太字.Checked), CStr(f.CheckBox下線.Checked)})
         Assert.True(Ink(f.PictureBox1.Image).Height < plain.Height)
+        解像度倍数 = 2
+        Try
+            Answering(Of Form)(Sub() f.ButtonFont参照.PerformClick(),
+                Sub(dialog) dialog.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick(), Function(x) x.Text = "Font")
+            Assert.Equal(20D, f.NumericUpDownFontSize.Value)
+        Finally
+            解像度倍数 = 1
+        End Try
         f.Close()
     End Sub
 

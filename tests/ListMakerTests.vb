@@ -38,6 +38,14 @@ Public Class ListMakerTests
         Assert.Equal("1", m.ComboBox数値step.Text)
         Assert.Equal({"０１", "０２", "０３"}, Texts())
         Assert.Equal({"01", "02", "03"}, Names())
+        m.CheckBox全角化.Checked = False
+        m.TextBox数字範囲先頭.Text = "0"
+        m.TextBox数字範囲最後.Text = "1"
+        m.ComboBox数値step.Text = "0.01"
+        m.ComboBox数値表現.Text = "0.00"
+        m.Button数値適用.PerformClick()
+        Assert.Equal(101, Texts.Length)
+        Assert.Equal("1.00", Texts.Last)
         m.Close()
     End Sub
 
@@ -56,6 +64,10 @@ Public Class ListMakerTests
         m.ComboBox文字指示.Text = "ギリシャ文字"
         m.作成リストmake()
         Assert.Equal({"Α", "α", "ω"}, {Texts(0), Texts(25), Texts.Last})
+        m.ComboBox文字指示.Text = "Ⅰ～Ⅹ"
+        m.BeginInvoke(Sub() m.TextBox表示前付加.Text = "<")
+        m.作成リストmake()
+        Assert.Equal({"<Ⅰ", "<Ⅱ", "<Ⅲ", "<Ⅳ", "<Ⅴ", "<Ⅵ", "<Ⅶ", "<Ⅷ", "<Ⅸ", "<Ⅹ"}, Texts())
         m.Close()
     End Sub
 
@@ -113,6 +125,18 @@ Public Class ListMakerTests
         m.ComboBoxファイル名方式.SelectedItem = "fileName"
         Assert.Equal({"sub dir"}, Names())
         m.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Cut_rule_summary_follows_the_chosen_rule()
+        設定.data = New Class設定情報
+        Dim r As New Formファイル名から切取規則
+        r.Show()
+        r.NumericUpDown先頭桁.Value = 3
+        Assert.Equal("3桁目以後を抽出", r.Label方法表示.Text)
+        r.ComboBox区切1.SelectedItem = "_"
+        Assert.Equal("記号の[ _ ]より後ろから最後まで", r.Label方法表示.Text)
+        r.Close()
     End Sub
 
     <Fact>
