@@ -8,7 +8,7 @@ Public Class Form1
     '起動時引数
     '/j<job,par,csv>　処理指令 ,par=パラメータファイル,csv=文字列csv
     '/t<文字列>,/f<ファイル名>,/i<設定ファイル>,/o<出力フォルダ>,/m<文字種別>
-    Dim 設定ファイパス As String
+    Dim 設定ファイルパス As String
     Dim 実行種別 As String = "" '実行時引数有りなら"J<式別>"を代入
     Dim 中断せよ As Boolean '一括処理中断フラグ
     ''' <summary>
@@ -59,7 +59,7 @@ Public Class Form1
         解像度倍数取得(Me)
         Buttonリスト編集.Select()
         PictureBox1.AllowDrop = True
-        設定ファイパス = 規定設定path()
+        設定ファイルパス = 規定設定path()
         処理対象リストファイル = 規定対象ファイル名()
 
         処理対象 = "" : 処理対象文字CSV = "" : 文字種別 = "" : 出力フォルダ = ""
@@ -89,7 +89,7 @@ Public Class Form1
                     Dim ex As String = Path.GetExtension(val).ToLower
                     Select Case ex
                         Case ".letset"                          '設定ファイル
-                            設定ファイパス = s1
+                            設定ファイルパス = s1
                         Case ".letjob"
                             Job指令 = s1
                             ' A .letjob file ends startup here; the job runs from Form1_Shown once
@@ -103,8 +103,8 @@ Public Class Form1
 
         If Job指令 = "" Then
             ' /i replaces the settings file, as a bare .letset path does, and /f the list file.
-            If 設定ファイル <> "" Then 設定ファイパス = 設定ファイル
-            設定読込(設定ファイパス)                                '処理対象読込にて設定ファイルパス登録
+            If 設定ファイル <> "" Then 設定ファイルパス = 設定ファイル
+            設定読込(設定ファイルパス)                                '処理対象読込にて設定ファイルパス登録
             If 出力フォルダ <> "" Then TextBox出力フォルダ.Text = 出力フォルダ
             If 処理対象 <> "" Then 処理対象リストファイル = 処理対象
             read辞書text()
@@ -155,8 +155,8 @@ Public Class Form1
             For ix = 0 To .infotbl.Rows.Count - 1
                 ProgressBarJob.Value = ix
                 Dim r As DataRow = .infotbl.Rows(ix)
-                設定ファイパス = r("設定ファイル").ToString
-                設定読込(設定ファイパス)                                '処理対象読込にて設定ファイルパス登録
+                設定ファイルパス = r("設定ファイル").ToString
+                設定読込(設定ファイルパス)                                '処理対象読込にて設定ファイルパス登録
                 TextBox出力フォルダ.Text = r("出力フォルダ").ToString
                 処理対象リストファイル = r("処理対象").ToString
                 出力名列 = CInt(nz(r("出力名列"), 0))
@@ -180,7 +180,7 @@ Public Class Form1
         ' Only interactive sessions save on close. The list goes to the default list file, not to
         ' the file that was loaded.
         If 実行種別 = "" Then
-            設定保存(設定ファイパス)
+            設定保存(設定ファイルパス)
             make辞書text(規定対象ファイル名())
         End If
     End Sub
@@ -439,7 +439,7 @@ Public Class Form1
     ''' Only pixels that match all four ARGB values get alpha 0, so antialiased edge pixels keep
     ''' their alpha.
     ''' </summary>
-    Private Sub 得定色の透明化(ByVal bmp As Bitmap, ByVal 調査色 As Color)
+    Private Sub 特定色の透明化(ByVal bmp As Bitmap, ByVal 調査色 As Color)
         Dim b As Bitmap = bmp
         Dim i, k As Integer
         Dim mk As Color
@@ -837,7 +837,7 @@ Public Class Form1
         色指定(設定.data.文字色情報, "文字色", 0)
     End Sub
 
-    Private Sub Button影字色指定_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button影字色.Click
+    Private Sub Button影字色_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button影字色.Click
         色指定(設定.data.影字色情報, "影字色", 1)
     End Sub
 
@@ -933,7 +933,7 @@ Public Class Form1
         フォント変更処理()
     End Sub
 
-    Private Sub CheckBox取り消し線_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox消線.CheckedChanged
+    Private Sub CheckBox消線_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox消線.CheckedChanged
         フォント変更処理()
     End Sub
 
@@ -959,7 +959,7 @@ Public Class Form1
         DispRtn()
     End Sub
 
-    Private Sub NumericUpDown縦調整_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown調整Y.ValueChanged
+    Private Sub NumericUpDown調整Y_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown調整Y.ValueChanged
         DispRtn()
     End Sub
 
@@ -1016,7 +1016,7 @@ Public Class Form1
         DispRtn()
     End Sub
 
-    Private Sub NumericUpDown余白_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown左右余白.ValueChanged
+    Private Sub NumericUpDown左右余白_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown左右余白.ValueChanged
         DispRtn()
     End Sub
 
@@ -1025,7 +1025,7 @@ Public Class Form1
         DispRtn()
     End Sub
 
-    Private Sub NumericUpDown文字間隔_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown字間隔.ValueChanged
+    Private Sub NumericUpDown字間隔_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown字間隔.ValueChanged
         DispRtn()
     End Sub
 
@@ -1070,8 +1070,8 @@ Public Class Form1
     Private Sub Button設定保存_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button設定保存.Click
         Dim sfd As New SaveFileDialog With {
             .Title = "設定状態の保存",
-            .InitialDirectory = Path.GetDirectoryName(設定ファイパス),
-            .FileName = Path.GetFileName(設定ファイパス),
+            .InitialDirectory = Path.GetDirectoryName(設定ファイルパス),
+            .FileName = Path.GetFileName(設定ファイルパス),
             .Filter = "設定 ファイル|*.letset",
             .RestoreDirectory = True,
             .ShowHelp = True,
@@ -1128,12 +1128,12 @@ Public Class Form1
 
     Private Sub Button設定読込_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button設定読込.Click
         With OpenFileDialog1
-            .InitialDirectory = Path.GetDirectoryName(設定ファイパス)
-            .FileName = Path.GetFileName(設定ファイパス)
+            .InitialDirectory = Path.GetDirectoryName(設定ファイルパス)
+            .FileName = Path.GetFileName(設定ファイルパス)
             .Filter = "設定ファイル(*.letset)|*.letset|all(*.*)|*.*"
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then
-                設定ファイパス = .FileName
-                設定読込(設定ファイパス)
+                設定ファイルパス = .FileName
+                設定読込(設定ファイルパス)
             End If
         End With
     End Sub

@@ -3,7 +3,7 @@ Public Class Formファイル名からリスト作成
 
     Private 区切記号 As String
 
-    Private Sub Formファイル名から切取規則_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Formファイル名からリスト作成_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         With 設定.data
             TextBoxファイル名フォルダ.Text = Get正式path(.ファイル名フォルダ)
             ComboBox対象.Text = .fk対象
@@ -27,7 +27,7 @@ Public Class Formファイル名からリスト作成
     ''' Settings are saved on every close, and Fmリスト作成 must be assigned before the form is shown, or
     ''' this handler and the apply button fail.
     ''' </summary>
-    Private Sub Formファイル名から切取規則_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Formファイル名からリスト作成_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         設定set()
         Fmリスト作成.Buttonファイル名から作成.Visible = True
     End Sub
@@ -86,11 +86,11 @@ Public Class Formファイル名からリスト作成
         表示設定()
     End Sub
 
-    Private Sub RadioButton0_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged
+    Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged
         表示設定()
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton2.CheckedChanged
+    Private Sub RadioButton2_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton2.CheckedChanged
         表示設定()
     End Sub
 
@@ -134,7 +134,7 @@ Public Class Formファイル名からリスト作成
         DragDropEffectSet(e)
     End Sub
 
-    Private Sub RadioButton0_CheckedChanged_1(sender As Object, e As EventArgs) Handles RadioButton0.CheckedChanged
+    Private Sub RadioButton0_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton0.CheckedChanged
         表示設定()
     End Sub
 

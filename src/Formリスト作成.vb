@@ -27,7 +27,7 @@ Public Class Formリスト作成
         Fmリスト編集.Close()
     End Sub
 
-    Private Sub TabControl1_SelectedIndexChanged1(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
+    Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
         設定.data.数字文字区分 = TabControl1.SelectedIndex
         ComboBox数値表現.Visible = TabControl1.SelectedIndex = 0
 
@@ -56,7 +56,7 @@ Public Class Formリスト作成
     Private 作成回数 As Integer
 
 
-    Private Sub Button適用_Click(sender As Object, e As EventArgs) Handles Button数値適用.Click
+    Private Sub Button数値適用_Click(sender As Object, e As EventArgs) Handles Button数値適用.Click
         作成リストmake()
     End Sub
 
@@ -423,7 +423,7 @@ Public Class Formリスト作成
         作成リストmake()
     End Sub
 
-    Private Sub CheckBox数字全角化_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox全角化.CheckedChanged
+    Private Sub CheckBox全角化_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox全角化.CheckedChanged
         作成リストmake()
     End Sub
 
@@ -452,7 +452,7 @@ Public Class Formリスト作成
     'file名選択
     Private Fmファイル名からリスト作成 As Formファイル名からリスト作成
 
-    Private Sub Buttonファイル名から文字列切取指定_Click(sender As Object, e As EventArgs) Handles Buttonファイル名から作成.Click
+    Private Sub Buttonファイル名から作成_Click(sender As Object, e As EventArgs) Handles Buttonファイル名から作成.Click
         ' A new form is made on each click. The button is hidden so that only one is opened.
         Fmファイル名からリスト作成 = New Formファイル名からリスト作成
         AddOwnedForm(Fmファイル名からリスト作成)
@@ -697,7 +697,7 @@ Public Class Formリスト作成
         End With
     End Sub
 
-    Private Sub ButtonOK_Click(sender As Object, e As EventArgs) Handles Button閉.Click
+    Private Sub Button閉_Click(sender As Object, e As EventArgs) Handles Button閉.Click
         Me.Close()
     End Sub
 

@@ -95,9 +95,9 @@ Public Class Form色指定
         Gr.Dispose()
 
         PictureBox1.Invalidate()
-        From1更新()
+        Form1更新()
     End Sub
-    Private Sub From1更新()
+    Private Sub Form1更新()
         Dim 色 As 色情報
 
         色.色1 = 色1.ToArgb
@@ -188,7 +188,7 @@ Public Class Form色指定
         Button色指定2.Left = x0 + x2 * xl
         Button色指定2.Top = y0 + y2 * yl
     End Sub
-    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox指定色数.SelectedIndexChanged
+    Private Sub ListBox指定色数_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox指定色数.SelectedIndexChanged
         ' 色数
         Select Case ListBox指定色数.Text
             Case "単　色"
@@ -204,7 +204,7 @@ Public Class Form色指定
         表示()
     End Sub
 
-    Private Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button閉.Click
+    Private Sub Button閉_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button閉.Click
         Me.Close()
     End Sub
 
