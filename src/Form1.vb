@@ -63,7 +63,7 @@ Public Class Form1
         処理対象リストファイル = 規定対象ファイル名()
 
         処理対象 = "" : 処理対象文字CSV = "" : 文字種別 = "" : 出力フォルダ = ""
-        JOB指令ファイル = "" : 処理対象文字CSV = "" : 設定ファイル = ""
+        JOB指令ファイル = "" : 設定ファイル = ""
 
         ' Each argument is a two-character switch followed by its value. An argument with no known
         ' switch, or an existing file (a Unix path such as /tmp/a.letjob starts like a switch), is
@@ -198,7 +198,6 @@ Public Class Form1
 
         ComboBox影方向.Visible = b
         Label方向.Visible = b
-        ComboBox影方向.Visible = b
         Label距離.Visible = b
         NumericUpDown影距離.Visible = b
         Button影字色.Visible = b
@@ -326,7 +325,7 @@ Public Class Form1
         ' The left edge uses the widened width times the margin ratio, so with width 180 and 5%
         ' the text starts at 9. 調整X is multiplied by 拡大率 so that it moves the same number of
         ' pixels after the shrink.
-        XY2.X = xy.X + XY2.Width * s + System.Convert.ToDouble(NumericUpDown調整X.Value) * 拡大率
+        XY2.X = xy.X + XY2.Width * s + NumericUpDown調整X.Value * 拡大率
         ' The Y adjustment is not scaled because the drawing bitmap is never taller than the
         ' picture.
         XY2.Y = XY2.Y + (NumericUpDown調整Y.Value + 行傾き)
@@ -355,7 +354,7 @@ Public Class Form1
             If Not IsNothing(Bmp背景画像) Then g描画.DrawImage(Bmp背景画像, 0, 0, bmp描画.Width, bmp描画.Height)
         End If
 
-        For ix = 0 To CInt(tsa) - 1
+        For ix = 0 To tsa - 1
             Dim 表示文字列 As String = ts(ix)
             ' The shadow is drawn before the text so that the text lies on top of it.
             If CheckBox影字.Checked Then 影文字描画(bmp描画, g描画, 表示文字列, XY2)
@@ -381,7 +380,7 @@ Public Class Form1
     ''' Draws the shadow at the chosen direction and distance, optionally blurred.
     ''' </summary>
     Private Sub 影文字描画(ByVal bmp0 As Bitmap, ByVal g As Graphics, ByVal 表示文字列 As String, ByVal xy As RectangleF)
-        Dim bokasi As Double = CDbl(NumericUpDown影ぼかし.Value)
+        Dim bokasi As Double = NumericUpDown影ぼかし.Value
         ' This brush is only used for the unblurred case; the loop makes its own brush for each
         ' alpha.
         Dim 影色 As Brush = 筆設定(xy, 設定.data.影字色情報, 255)
@@ -440,16 +439,15 @@ Public Class Form1
     ''' their alpha.
     ''' </summary>
     Private Sub 特定色の透明化(ByVal bmp As Bitmap, ByVal 調査色 As Color)
-        Dim b As Bitmap = bmp
         Dim i, k As Integer
         Dim mk As Color
 
-        For i = 0 To b.Height - 1
-            For k = 0 To b.Width - 1
-                mk = b.GetPixel(k, i)
+        For i = 0 To bmp.Height - 1
+            For k = 0 To bmp.Width - 1
+                mk = bmp.GetPixel(k, i)
                 If 調査色 = mk Then
-                    mk = Color.FromArgb(CInt(0), CInt(mk.R), CInt(mk.G), CInt(mk.B))
-                    b.SetPixel(k, i, mk)
+                    mk = Color.FromArgb(0, mk.R, mk.G, mk.B)
+                    bmp.SetPixel(k, i, mk)
                 End If
             Next
         Next
@@ -510,10 +508,10 @@ Public Class Form1
                 Next fy
 
                 'div はベースとなる要素の数（2 * 偏差 + 1）の２乗より１大きいです
-                TI = RGBRange(CInt(TI \ div))
-                UI = RGBRange(CInt(UI \ div))
-                VI = RGBRange(CInt(VI \ div))
-                WI = RGBRange(CInt(WI \ div))
+                TI = RGBRange(TI \ div)
+                UI = RGBRange(UI \ div)
+                VI = RGBRange(VI \ div)
+                WI = RGBRange(WI \ div)
                 ' Any partly visible pixel becomes fully opaque.
                 If WI <> 0 Then WI = 255
 
@@ -557,7 +555,7 @@ Public Class Form1
     End Function
 
     Public Function alfaColorSet(ByVal alfa As Integer, ByVal cl As Color) As Color
-        Return Color.FromArgb(CInt(alfa), CInt(cl.R), CInt(cl.G), CInt(cl.B))
+        Return Color.FromArgb(alfa, cl.R, cl.G, cl.B)
     End Function
 
     ''' <summary>
@@ -820,11 +818,9 @@ Public Class Form1
 
         ' The control value is divided by 解像度倍数 and rounded to a whole size. Example: 48 with a
         ' factor of 2 gives 24.
-        Dim sz As Single = CSng(Math.Round(System.Convert.ToDouble(NumericUpDownFontSize.Value) / 解像度倍数))
-        Dim FontSample As Font = New Font(ComboBoxFont名.Text,
+        Dim sz As Single = CSng(Math.Round(NumericUpDownFontSize.Value / 解像度倍数))
+        Return New Font(ComboBoxFont名.Text,
             sz, cf)
-
-        Return FontSample
     End Function
 
 #End Region
@@ -1169,18 +1165,18 @@ Public Class Form1
             CheckBox影字.Checked = .影字
             ComboBox影方向.Text = .影方向
             NumericUpDown影距離.Value = .影距離
-            NumericUpDown影ぼかし.Value = CInt(.影ぼかし)
+            NumericUpDown影ぼかし.Value = .影ぼかし
             NumericUpDown左右余白.Value = .左右余白
             ComboBox横配置.Text = .横配置
             NumericUpDown字間隔.Value = .字間隔
 
             TextBox改行指示記号.Text = .改行指示記号
 
-            NumericUpDownX.Value = CInt(.横幅)
-            NumericUpDownY.Value = CInt(.縦幅)
-            NumericUpDown調整X.Value = CInt(.調整X)
-            NumericUpDown調整Y.Value = CInt(.調整Y)
-            NumericUpDown行間.Value = CInt(.行間)
+            NumericUpDownX.Value = .横幅
+            NumericUpDownY.Value = .縦幅
+            NumericUpDown調整X.Value = .調整X
+            NumericUpDown調整Y.Value = .調整Y
+            NumericUpDown行間.Value = .行間
             CheckBox背景透過.Checked = .背景透過
             CheckBox背景画像.Checked = .背景画像
             背景画像path = Get正式path(.背景画像ファイル名)
@@ -1435,7 +1431,7 @@ Public Class Form1
             Dim ss() As String = Split(row, vbTab)
             ' A row needs at least max(出力名列, 作成文列) + 1 fields. Example: columns 0 and 1 need two
             ' fields, so blank lines are dropped.
-            If CInt(ss.Length - 1) < 行数 Then Continue For
+            If ss.Length - 1 < 行数 Then Continue For
 
             Dim r As DataRow = 辞書table.NewRow()
 

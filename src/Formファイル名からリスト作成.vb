@@ -54,7 +54,7 @@ Public Class Formファイル名からリスト作成
 
     Sub 表示設定()
 
-        Dim v As Object = RadioButton1.Checked
+        Dim v As Boolean = RadioButton1.Checked
         NumericUpDown先頭桁.Visible = v
         Label1文字目以後.Visible = v
 
@@ -62,7 +62,7 @@ Public Class Formファイル名からリスト作成
         ComboBox区切1.Visible = v
         Label_より後ろから最後まで.Visible = v
 
-        Dim set表示 As Object = ""
+        Dim set表示 As String = ""
         If RadioButton0.Checked Then set表示 = "元のファイル名まま採用"
         If RadioButton1.Checked Then set表示 = NumericUpDown先頭桁.Value & "桁目以後を抽出"
         If RadioButton2.Checked Then set表示 = "記号の[ " & ComboBox区切1.Text & " ]より後ろから最後まで"

@@ -195,8 +195,8 @@ Public Class Formリスト作成
     End Sub
     Private Sub 文字リスト作成(cd0 As Integer, cd9 As Integer)
         ' These bounds are the range ChrW accepts. If cd0 is greater than cd9, nothing is added.
-        cd0 = Math.Max(cd0, Short.MinValue) 'Short.MinValue
-        cd9 = Math.Min(cd9, 65535)  'UShort.MaxValue
+        cd0 = Math.Max(cd0, Short.MinValue)
+        cd9 = Math.Min(cd9, UShort.MaxValue)
 
         With 画像文字列s
             For ch = cd0 To cd9
@@ -227,7 +227,7 @@ Public Class Formリスト作成
             ' Example: "&hFFFF" yields -1, and adding 65536 makes it 65535.
             v += 65536
         End If
-        v = Math.Min(v, 65535)
+        v = Math.Min(v, UShort.MaxValue)
 
         Return v
     End Function
@@ -305,10 +305,10 @@ Public Class Formリスト作成
 
         'ファイル名のみリストアップ
         Dim fls = Directory.GetFiles(fP)
-        Dim flds As Object = Directory.GetDirectories(fP)
+        Dim flds = Directory.GetDirectories(fP)
 
         'fileNames退避バッファのサイズを算出
-        Dim sz = fls.Length + flds.length - 1
+        Dim sz = fls.Length + flds.Length - 1
         ' The buffer is sized for files plus folders, so either branch fits. Slots left over by
         ' skipped entries stay Nothing.
         ReDim fileNames(sz)

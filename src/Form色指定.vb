@@ -134,7 +134,6 @@ Public Class Form色指定
             .Color = 色
             .AnyColor = True
             .FullOpen = True
-            .AnyColor = True
 
             If .ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 色 = .Color
