@@ -43,13 +43,11 @@ Public Class Formファイル名から切取規則
     '   表示設定
     Sub 表示設定()
         With 設定.data
-            ' Follows the controls, so the summary changes with them. With no button checked, the
-            ' saved .fk方法 is used; a value outside 0 to 2 keeps the old text.
-            Select Case If(RadioButton0.Checked, 0, If(RadioButton1.Checked, 1, If(RadioButton2.Checked, 2, .fk方法)))
-                Case 0 : .fk方法表示 = "元のファイル名まま採用"
-                Case 1 : .fk方法表示 = NumericUpDown先頭桁.Value & "桁目以後を抽出"
-                Case 2 : .fk方法表示 = "記号の[ " & ComboBox区切1.Text & " ]より後ろから最後まで"
-            End Select
+            ' Follows the controls, as Formファイル名からリスト作成 does. With no button checked the old
+            ' text stays.
+            If RadioButton0.Checked Then .fk方法表示 = "元のファイル名まま採用"
+            If RadioButton1.Checked Then .fk方法表示 = NumericUpDown先頭桁.Value & "桁目以後を抽出"
+            If RadioButton2.Checked Then .fk方法表示 = "記号の[ " & ComboBox区切1.Text & " ]より後ろから最後まで"
             Label方法表示.Text = .fk方法表示
         End With
     End Sub
